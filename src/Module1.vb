@@ -5,6 +5,11 @@ Module Module1
     ''' </summary>
     Public OSDCleared As Boolean
 
+    ''' <summary>
+    ''' VB6's colour constant for green.
+    ''' </summary>
+    Public Const vbGreen As Integer = &HFF00
+
 
     Sub MAIN()
 
