@@ -175,6 +175,11 @@ Errorhandler:
 End Sub
 
 Private Sub cmdShowicons_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdShowicons.Click
+On Error GoTo Errorhandler
+        Dim hWnd1 As Integer
+    ' show
+       hWnd1 = FindWindowEx(0, 0, "Progman", vbNullString)
+       ShowWindow(hWnd1, 5)
 
 Exit Sub
 Errorhandler:
