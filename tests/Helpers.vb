@@ -55,11 +55,11 @@ Friend Module Helpers
     ''' <summary>
     ''' Runs the form's messages until the condition holds or the time is up.
     ''' </summary>
-    Friend Function Pump(ByVal milliseconds As Integer, Optional ByVal condition As Func(Of Boolean) = Nothing) As Boolean
+    Friend Function Pump(ByVal milliseconds As Integer, ByVal condition As Func(Of Boolean)) As Boolean
         Dim watch As Stopwatch = Stopwatch.StartNew()
         Do While watch.ElapsedMilliseconds < milliseconds
             Application.DoEvents()
-            If condition IsNot Nothing AndAlso condition() Then Return True
+            If condition() Then Return True
             Threading.Thread.Sleep(10)
         Loop
         Return False
