@@ -4,13 +4,14 @@ Friend Class cOSD
     Private Declare Function GetDesktopWindow Lib "user32" () As Integer
     Private Declare Function GetWindowDC Lib "user32" (ByVal hwnd As Integer) As Integer
     Private Declare Function SelectObject Lib "gdi32" (ByVal hdc As Integer, ByVal hObject As Integer) As Integer
+    Private Declare Function DeleteObject Lib "gdi32" (ByVal hObject As Integer) As Integer
     Private Declare Function SetTextColor Lib "gdi32" (ByVal hdc As Integer, ByVal crColor As Integer) As Integer
     Private Declare Function SetBkMode Lib "gdi32" (ByVal hdc As Integer, ByVal nBkMode As Integer) As Integer
     Private Declare Function TextOut Lib "gdi32" Alias "TextOutA" (ByVal hdc As Integer, ByVal x As Integer, ByVal y As Integer, ByVal lpString As String, ByVal nCount As Integer) As Integer
     Private Declare Function ReleaseDC Lib "user32" (ByVal hwnd As Integer, ByVal hdc As Integer) As Integer
 
     Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
-    Private Declare Function RedrawWindow Lib "user32" (ByVal hwnd As Integer, ByRef lprcUpdate As Double, ByVal hrgnUpdate As Integer, ByVal fuRedraw As Integer) As Integer
+    Private Declare Function RedrawWindow Lib "user32" (ByVal hwnd As Integer, ByVal lprcUpdate As IntPtr, ByVal hrgnUpdate As Integer, ByVal fuRedraw As Integer) As Integer
 
     Private Const RDW_ALLCHILDREN As Short = &H80
     Private Const RDW_ERASE As Short = &H4
@@ -68,17 +69,18 @@ Friend Class cOSD
 
         Dim lAppDC As Integer
         Dim lFont As Integer
+        Dim lOldFont As Integer
         Dim lRetVal As Integer
         Dim hwnd As Integer
 
         ' m_Font may be set to Nothing through Font. The call then fails here and the error ends
         ' up in the message box.
-        lFont = CreateFont(CInt(m_Font.SizeInPoints), 0, 0, 0, CInt(m_Font.Bold), CInt(m_Font.Italic), CInt(m_Font.Underline), CInt(m_Font.Strikeout), m_Font.GdiCharSet, 0, 0, 0, 0, m_Font.Name)
+        lFont = CreateFont(CInt(m_Font.SizeInPoints), 0, 0, 0, IIf(m_Font.Bold, FW_BOLD, FW_NORMAL), CInt(m_Font.Italic), CInt(m_Font.Underline), CInt(m_Font.Strikeout), m_Font.GdiCharSet, 0, 0, 0, 0, m_Font.Name)
 
         hwnd = GetDesktopWindow()
         ' The DC must go back through ReleaseDC with this same hwnd.
         lAppDC = GetWindowDC(hwnd)
-        lRetVal = SelectObject(lAppDC, lFont)
+        lOldFont = SelectObject(lAppDC, lFont)
 
         lRetVal = SetTextColor(lAppDC, aFontColor)
         ' Transparent mode draws only the glyphs and leaves the screen behind them showing.
@@ -86,6 +88,9 @@ Friend Class cOSD
         ' TextOut takes x then y, so aLeft comes before aTop, the reverse of ShowText's parameter
         ' order. Both are desktop pixels.
         lRetVal = TextOut(lAppDC, aLeft, aTop, aText, Len(aText))
+        ' Put the DC's own font back, so that the new one can be deleted.
+        lRetVal = SelectObject(lAppDC, lOldFont)
+        lRetVal = DeleteObject(lFont)
 
         lRetVal = ReleaseDC(hwnd, lAppDC)
 

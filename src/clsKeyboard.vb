@@ -59,9 +59,9 @@ Friend Class clsKeyboard
         On Error GoTo Err_Handler
         ' 20 is &H14, the Caps Lock code, the same as keyCapsLock. The low bit of the result is
         ' the toggle state.
-        bCapsLock = (GetKeyState(20) <> 0)
-        bNumLock = (GetKeyState(&H90) <> 0)
-        bScrollLock = (GetKeyState(&H91) <> 0)
+        bCapsLock = ((GetKeyState(20) And 1) <> 0)
+        bNumLock = ((GetKeyState(&H90) And 1) <> 0)
+        bScrollLock = ((GetKeyState(&H91) And 1) <> 0)
         Exit Sub
 
 Err_Handler:

@@ -383,8 +383,8 @@ reader = New System.IO.FileInfo(My.Application.Info.DirectoryPath & "\scr.pos")
     tmrTestCaps.Enabled = True
         Exit Sub
 Errorhandler:
-    ' Any handled error ends Load here, so the steps after the failing line, including enabling
-    ' tmrTestCaps, do not run. Error 53 is passed over with no message.
+    ' Any handled error ends Load here, so the steps after the failing line do not run, but
+    ' tmrTestCaps is still started below. Error 53 is passed over with no message.
     Select Case Err.Number
         Case 53
         Case 75
@@ -396,6 +396,7 @@ Errorhandler:
         Case Else
             MsgBox("DKOSD Load - Error: " & Err.Number & " " & Err.Description, MsgBoxStyle.Information)
     End Select
+    tmrTestCaps.Enabled = True
 End Sub
 
 Private Sub mnuShowinScreen2_click(sender As System.Object, e As System.EventArgs)

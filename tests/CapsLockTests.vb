@@ -1,5 +1,8 @@
 Public Class CapsLockTests
 
+    ' The Windows stand-in counts the fonts that are made and not yet deleted.
+    Private Declare Function GetGuiResources Lib "win32" (ByVal hProcess As IntPtr, ByVal uiFlags As Integer) As Integer
+
     Private Shared Function Shows(ByVal frm As frmOSD, ByVal state As String) As Boolean
         Return Pump(3000, Function() frm.Visible AndAlso frm.niMain.Text = "DKOSD - Caps Lock is " & state)
     End Function
@@ -28,6 +31,21 @@ Public Class CapsLockTests
             Assert.True(Shows(frm, "OFF"))
             Assert.Empty(Boxes)
         Finally
+            CloseForm(frm)
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub ALoadErrorStillStartsTheCapsLockCheck()
+        RemoveSettings()
+        ' scr.pos cannot be written when a folder stands in its place.
+        Dim folder As String = Path.Combine(SettingsFolder, "scr.pos")
+        Directory.CreateDirectory(folder)
+        Dim frm As frmOSD = LoadForm()
+        Try
+            Assert.True(Shows(frm, "OFF"))
+        Finally
+            Directory.Delete(folder)
             CloseForm(frm)
         End Try
     End Sub
@@ -66,13 +84,15 @@ Public Class CapsLockTests
     <InlineData("cmdShow")>
     <InlineData("cmdCapNum")>
     <InlineData("cmdRemove")>
-    Public Sub HiddenButtonRunsWithoutItsErrorBox(ByVal name As String)
+    Public Sub HiddenButtonRunsWithoutItsErrorBoxAndKeepsNoFont(ByVal name As String)
         RemoveSettings()
         Dim frm As frmOSD = LoadForm()
         Try
             Dim button As Button = frm.Controls(name)
             button.Visible = True
+            Dim fonts As Integer = GetGuiResources(Process.GetCurrentProcess().Handle, 0)
             Assert.Null(BoxText(Sub() button.PerformClick()))
+            Assert.Equal(fonts, GetGuiResources(Process.GetCurrentProcess().Handle, 0))
         Finally
             CloseForm(frm)
         End Try

@@ -37,7 +37,7 @@ int GetDesktopWindow(void) { return display() ? (int)DefaultRootWindow(display()
 int GetWindowDC(int hwnd) { return hwnd; }
 int ReleaseDC(int hwnd, int hdc) { return 1; }
 
-int RedrawWindow(int hwnd, double *update, int region, int flags)
+int RedrawWindow(int hwnd, const void *update, int region, int flags)
 {
     fprintf(stderr, "RedrawWindow %d %#x\n", hwnd, flags);
     return 1;
@@ -52,13 +52,34 @@ int ShowWindow(int hwnd, int cmd)
     return 0;
 }
 
-/* gdi32 */
+/* gdi32: fonts are only counted, and the one DC keeps track of the object selected into it. */
+static int fonts, next_font = 0x100, selected;
+
 int CreateFontA(int h, int w, int e, int o, int weight, int i, int u, int s, int c, int op, int cp, int q, int paf, const char *face)
 {
+    fonts++;
+    return next_font++;
+}
+
+int SelectObject(int hdc, int obj)
+{
+    int old = selected;
+    selected = obj;
+    return old;
+}
+
+/* As in Windows, an object still selected into a DC is not deleted. */
+int DeleteObject(int obj)
+{
+    if (!obj || obj == selected)
+        return 0;
+    fonts--;
     return 1;
 }
 
-int SelectObject(int hdc, int obj) { return 0; }
+/* user32: GR_GDIOBJECTS (0) gives the number of fonts not yet deleted. */
+int GetGuiResources(void *process, int flags) { return flags == 0 ? fonts : 0; }
+
 int SetTextColor(int hdc, int color) { return 0; }
 int SetBkMode(int hdc, int mode) { return 0; }
 
