@@ -1,5 +1,6 @@
 /* Stand-in for the Windows API (kernel32, user32, gdi32) under Mono, which binds the program's
- * Declare ... Lib only to a native library. It holds just the functions the program calls.
+ * Declare ... Lib only to a native library. It holds just the functions the program calls, and
+ * GetGuiResources, through which the tests count fonts.
  * Key state comes from the X server; nothing is drawn: each call that would change the screen
  * writes one line to standard error, so a run shows what the program asked of Windows. */
 #include <stdio.h>
