@@ -57,11 +57,10 @@ Friend Class clsKeyboard
 
         ' Get CapsLock Status
         On Error GoTo Err_Handler
-        ' 20 is &H14, the Caps Lock code, the same as keyCapsLock. The low bit of the result is
-        ' the toggle state.
-        bCapsLock = ((GetKeyState(20) And 1) <> 0)
-        bNumLock = ((GetKeyState(&H90) And 1) <> 0)
-        bScrollLock = ((GetKeyState(&H91) And 1) <> 0)
+        ' The low bit of the result is the toggle state.
+        bCapsLock = ((GetKeyState(enumKeys.keyCapsLock) And 1) <> 0)
+        bNumLock = ((GetKeyState(enumKeys.keyNumLock) And 1) <> 0)
+        bScrollLock = ((GetKeyState(enumKeys.keyScrollLock) And 1) <> 0)
         Exit Sub
 
 Err_Handler:

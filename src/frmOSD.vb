@@ -131,7 +131,7 @@ On Error GoTo Errorhandler
         Me.lngLeft = (PixelsToTwipsY(System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) / TwipsPerPixelY) - o.Font.SizeInPoints - 50
         'The message string in the font color wanted and put in the size and location.
         '###############################################################################
-        o.ShowText("Caps Lock is ON", 300, 250, &HFF00)
+        o.ShowText("Caps Lock is ON", 300, 250, vbGreen)
         tmrRemoveText.Enabled = True
         '###############################################################################
     Else
@@ -145,7 +145,7 @@ On Error GoTo Errorhandler
         End If
         'The message string in the font color wanted and put in the size and location.
         '###############################################################################
-        o.ShowText("Caps Lock is OFF", 300, 250, &HFF00)
+        o.ShowText("Caps Lock is OFF", 300, 250, vbGreen)
         '###############################################################################
     End If
     tmrRemoveText.Enabled = True
@@ -209,7 +209,7 @@ Private Sub cmdShow_Click(ByVal eventSender As System.Object, ByVal eventArgs As
     o.Font = FontChangeSize(o.Font, 72)
     'The message string in the font color wanted and put in the size and location.
     '###############################################################################
-    o.ShowText(Text1.Text, 300, 250, &HFF00)
+    o.ShowText(Text1.Text, 300, 250, vbGreen)
     '###############################################################################
 
 End Sub

@@ -20,7 +20,7 @@ Namespace My
 
         Public Shadows ReadOnly Property CapsLock() As Boolean
             Get
-                Return (GetKeyState(&H14) And 1) <> 0
+                Return (GetKeyState(clsKeyboard.enumKeys.keyCapsLock) And 1) <> 0
             End Get
         End Property
 
