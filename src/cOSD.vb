@@ -96,9 +96,6 @@ Friend Class cOSD
 
         Exit Sub
 Err_Handler:
-        Dim lErr As Integer
-        lErr = Err.Number
-
         MsgBox("Display Caps OSD Function - Error: " & Err.Number & " " & Err.Description, MsgBoxStyle.Information)
     End Sub
 
@@ -119,9 +116,6 @@ Err_Handler:
 
         Exit Sub
 Err_Handler:
-        Dim lErr As Integer
-        lErr = Err.Number
-
         MsgBox("Clear Cap OSD Function - Error: " & Err.Number & " " & Err.Description, MsgBoxStyle.Information)
     End Sub
 

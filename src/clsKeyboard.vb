@@ -64,9 +64,6 @@ Friend Class clsKeyboard
         Exit Sub
 
 Err_Handler:
-        Dim lErr As Integer
-        lErr = Err.Number
-
         MsgBox("Caps Lock keystate - Error: " & Err.Number & " " & Err.Description, MsgBoxStyle.Information)
 
     End Sub

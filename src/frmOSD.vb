@@ -43,7 +43,6 @@ Private Declare Function ShowWindow Lib "user32" (ByVal hwnd As Integer, ByVal n
 
 Private Sub getScreen2Position()
 On Error GoTo Errorhandler
-        Dim FSO, File
         Dim txtModule As String
 Dim FileWriter As System.IO.StreamWriter
 Dim PositionInfo As System.IO.FileInfo
@@ -51,10 +50,6 @@ Dim outstr As String
 Dim ReadFile As System.IO.StreamReader
     Dim fsoScrSettings As System.IO.FileInfo
 
-Dim AllScreens As System.Windows.Forms.Screen()
-
-'  Retrieves all screens.
-AllScreens = System.Windows.Forms.Screen.AllScreens
 ' Without scr.pos no second-screen lookup takes place, and scr.num is still set to Screen2.
 If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\scr.pos") = True Then
             fsoScrSettings = New System.IO.FileInfo(My.Application.Info.DirectoryPath & "\scr.pos")
@@ -158,14 +153,12 @@ End Sub
 Private Sub cmdHideIcons_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles cmdHideIcons.Click
 On Error GoTo Errorhandler
 
-        Dim hWnd1, hWnd2, hWnd3 As Integer
+        Dim hWnd1 As Integer
 
     ' hide
-       hWnd3 = 0
-       hWnd2 = 0
        ' With parent and child both 0, FindWindowEx searches the top-level windows for class
        ' "Progman". ShowWindow with 0 hides that window.
-       hWnd1 = FindWindowEx(hWnd3, hWnd2, "Progman", vbNullString)
+       hWnd1 = FindWindowEx(0, 0, "Progman", vbNullString)
        ShowWindow(hWnd1, 0)
 
 Exit Sub
@@ -275,10 +268,6 @@ On Error GoTo Errorhandler
         'if well place the OSD at that position
         Dim fsoScrSettings As System.IO.FileInfo
         Dim outstr As String
-        Dim txtModule As String
-        Dim CreateFile As String
-        Dim FileWriter As System.IO.StreamWriter
-        Dim PositionInfo As System.IO.FileInfo
         Dim ReadFile As System.IO.StreamReader
 
         'Open the file
@@ -312,8 +301,6 @@ On Error GoTo Errorhandler
             '###############################################################################
             'The file does not exist, create it.
             strmyOSFileName = My.Application.Info.DirectoryPath & "\scr.pos"
-            Dim inputString As String
-            inputString = "Top"
             
 
         Dim PositionInfo As System.IO.FileInfo
@@ -336,10 +323,6 @@ On Error GoTo Errorhandler
         'if well show the OSD on single screen or screen 2
         Dim fsoScrSettings As System.IO.FileInfo
         Dim outstr As String
-        Dim txtModule As String
-        Dim CreateFile As String
-
-        Dim PositionInfo As System.IO.FileInfo
         Dim ReadFile As System.IO.StreamReader
         
         'Open the file
@@ -415,8 +398,6 @@ End Sub
                 lngLeft = (PixelsToTwipsY((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) / 2) / TwipsPerPixelY) - c.Font.SizeInPoints * 2 - 250
 
             strmyOSFileName = My.Application.Info.DirectoryPath & "\scr.pos"
-            Dim inputString As String
-            inputString = "Top"
 
         Dim PositionInfo As System.IO.FileInfo
         Dim FileWriter As System.IO.StreamWriter
@@ -456,8 +437,6 @@ End Sub
                 lngTop = (PixelsToTwipsY((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Height)) / TwipsPerPixelY) - c.Font.SizeInPoints - 115
                 lngLeft = (PixelsToTwipsY((System.Windows.Forms.Screen.PrimaryScreen.Bounds.Width) / 2) / TwipsPerPixelY) - (c.Font.SizeInPoints) * 2 - 250
                 strmyOSFileName = My.Application.Info.DirectoryPath & "\scr.pos"
-            Dim inputString As String
-            inputString = "Bottom"
 
         Dim PositionInfo As System.IO.FileInfo
         Dim FileWriter As System.IO.StreamWriter
@@ -523,8 +502,6 @@ Public Sub TestCaps()
 On Error Resume Next
 ' Check for and toggle the status of capslock
     'and display a message on the screen
-    Dim g As Graphics, t As Drawing.Point, b As Single
-
     Dim o As New cOSD
     Dim fntFamily As FontFamily
 Dim intStyle As Integer
@@ -641,9 +618,7 @@ On Error GoTo Errorhandler
     Dim capsinfo As Boolean
     ' The state is read on every tick, and TestCaps decides whether anything changed.
     capsinfo = My.Computer.Keyboard.CapsLock
-    ' ToString gives "True" or "False", which VB converts back to Boolean, so the branch follows
-    ' the Caps Lock state.
-    If capsinfo.ToString Then
+    If capsinfo Then
         myCapsOn = "True"
         myCapsOff = "False"
     Else
