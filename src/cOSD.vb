@@ -122,12 +122,12 @@ Err_Handler:
     ''' <summary>
     ''' Gives ShowText a usable font before the Font property is ever set.
     ''' </summary>
-    Private Sub Class_Initialize_Renamed()
+    Private Sub Class_Initialize()
         m_Font = Control.DefaultFont.Clone()
     End Sub
 
     Public Sub New()
         MyBase.New()
-        Class_Initialize_Renamed()
+        Class_Initialize()
     End Sub
 End Class

@@ -43,7 +43,7 @@ Friend Class clsKeyboard
 
     Private Declare Function MapVirtualKey Lib "user32" Alias "MapVirtualKeyA" (ByVal wCode As Integer, ByVal wMapType As Integer) As Integer
     '  See Also    VkKeyScan, VkKeyScanEx, RegisterHotKey, ToAscii, ToAsciiEx, ToUnicode, ToUnicodeEx
-    Private Declare Function VkKeyScan Lib "user32" Alias "VkKeyScanA" (ByVal cChar_Renamed As Byte) As Short
+    Private Declare Function VkKeyScan Lib "user32" Alias "VkKeyScanA" (ByVal ch As Byte) As Short
     Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As Integer)
     Private Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
 

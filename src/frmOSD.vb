@@ -43,7 +43,7 @@ Private Declare Function ShowWindow Lib "user32" (ByVal hwnd As Integer, ByVal n
 
 Private Sub getScreen2Position()
 On Error GoTo Errorhandler
-        Dim txtModule As String
+        Dim strScrNumFileName As String
 Dim FileWriter As System.IO.StreamWriter
 Dim PositionInfo As System.IO.FileInfo
 Dim outstr As String
@@ -71,9 +71,9 @@ If System.IO.File.Exists(My.Application.Info.DirectoryPath & "\scr.pos") = True 
 End If
 
         ' CreateText replaces any earlier content of scr.num.
-        txtModule = My.Application.Info.DirectoryPath & "\scr.num"
+        strScrNumFileName = My.Application.Info.DirectoryPath & "\scr.num"
             
-    PositionInfo = New System.IO.FileInfo(txtModule)
+    PositionInfo = New System.IO.FileInfo(strScrNumFileName)
 
     ' Create the file.
     FileWriter = PositionInfo.CreateText()
@@ -505,7 +505,7 @@ On Error Resume Next
     Dim o As New cOSD
     Dim fntFamily As FontFamily
 Dim intStyle As Integer
-Dim strnEmphasis As StringFormat
+Dim strEmphasis As StringFormat
 Dim myPath As Drawing2D.GraphicsPath
 Dim intSize As Integer
 Dim strText As String
@@ -542,10 +542,10 @@ Dim strText As String
                 fntFamily = New FontFamily("Arial")
                 intStyle = FontStyle.Regular
                 intSize = 80
-                strnEmphasis = StringFormat.GenericDefault
+                strEmphasis = StringFormat.GenericDefault
                 ' The path is built at size 80 with the glyphs starting at the form's top-left
                 ' corner.
-                myPath.AddString(strText, fntFamily, intStyle, intSize, New Point(0, 0), strnEmphasis)
+                myPath.AddString(strText, fntFamily, intStyle, intSize, New Point(0, 0), strEmphasis)
 
                 ' The window shows only inside the letter outlines, so with the lime back color
                 ' the text appears as lime letters. Glyphs reaching past the form size set in Load
